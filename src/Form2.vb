@@ -1,0 +1,87 @@
+Public Class Form2
+    Dim a As Integer
+    Dim userName As String = ""
+    Dim lastUpdate As String = ""
+
+    Public Sub New()
+        InitializeComponent()
+        AddHandler Me.Load, AddressOf Form2_Load
+    End Sub
+
+    Private Sub Honolulu_Click(sender As Object, e As EventArgs) Handles Honolulu.Click
+        NextQuestion("1")
+    End Sub
+
+    Private Sub Oafuisland_Click(sender As Object, e As EventArgs) Handles Oafuisland.Click
+        NextQuestion("2")
+    End Sub
+
+    Private Sub Hawaiiisland_Click(sender As Object, e As EventArgs) Handles Hawaiiisland.Click
+        NextQuestion("3")
+    End Sub
+
+    Private Sub Mauiisland_Click(sender As Object, e As EventArgs) Handles Mauiisland.Click
+        NextQuestion("4")
+    End Sub
+
+    Private Sub NextQuestion(ByVal isla As String)
+        ' Column 1 holds the pick, column 2 the expected answer.
+        Form1.Haw(a, 1) = isla
+        If Form1.Haw(a, 2) = isla Then
+
+        Else
+            '失敗
+            MsgBox("Mistake", , "Hawaii")
+        End If
+        a = a + 1
+
+        If a > 200 Then
+            Me.Close()
+        End If
+        ' An empty question marks the end; stepping a back makes later clicks overwrite the last
+        ' row's answer.
+        If Form1.Haw(a, 0) = "" Then
+            a = a - 1
+            Question.Text = "Question END"
+        Else
+            Question.Text = "Q" & a & ":" & Form1.Haw(a, 0)
+        End If
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        On Error GoTo Lerro
+        Dim hawdata As String = "Hawaii.txt"
+
+        Dim objWriter As New System.IO.StreamWriter(hawdata, False)
+
+        objWriter.Write(userName & vbCrLf)
+
+        lastUpdate = Format(Now, "yyyy/MM/dd HH:mm:ss")
+        objWriter.Write(lastUpdate & vbCrLf)
+
+        a = 1
+        ' And binds tighter than Or: rows are written until one has all three columns empty, or a
+        ' reaches 200. This also moves a, the row that answer clicks write to.
+        Do Until Form1.Haw(a, 0) = "" And Form1.Haw(a, 1) = "" And Form1.Haw(a, 2) = "" Or a >= 200
+            objWriter.Write(Form1.Haw(a, 0) & vbCrLf)
+            objWriter.Write(Form1.Haw(a, 1) & vbCrLf)
+            objWriter.Write(Form1.Haw(a, 2) & vbCrLf)
+            a = a + 1
+        Loop
+
+        ToolStripStatusLabel2.Text = "Last Update:" & lastUpdate
+
+Lerro:
+        objWriter.Close()
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        a = 1
+        Do Until Form1.Haw(a, 0) = "" And Form1.Haw(a, 1) = "" And Form1.Haw(a, 2) = "" Or a >= 200
+            a = a + 1
+        Loop
+        ' With rows 1 to 5 filled, a is 6 here.
+        Form1.setlbl(a)
+        Me.Close()
+    End Sub
+End Class
