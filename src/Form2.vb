@@ -8,6 +8,11 @@ Public Class Form2
         AddHandler Me.Load, AddressOf Form2_Load
     End Sub
 
+    Private Sub Form2_Load(sender As Object, e As EventArgs)
+        a = 1
+        Question.Text = "Q" & a & ":" & Form1.Haw(a, 0)
+    End Sub
+
     Private Sub Honolulu_Click(sender As Object, e As EventArgs) Handles Honolulu.Click
         NextQuestion("1")
     End Sub
@@ -26,6 +31,7 @@ Public Class Form2
 
     Private Sub NextQuestion(ByVal isla As String)
         ' Column 1 holds the pick, column 2 the expected answer.
+        If Form1.Haw(a, 0) = "" Then Exit Sub
         Form1.Haw(a, 1) = isla
         If Form1.Haw(a, 2) = isla Then
 
@@ -38,10 +44,8 @@ Public Class Form2
         If a > 200 Then
             Me.Close()
         End If
-        ' An empty question marks the end; stepping a back makes later clicks overwrite the last
-        ' row's answer.
+        ' An empty question marks the end; a stays on it, so later clicks change nothing.
         If Form1.Haw(a, 0) = "" Then
-            a = a - 1
             Question.Text = "Question END"
         Else
             Question.Text = "Q" & a & ":" & Form1.Haw(a, 0)
@@ -59,14 +63,14 @@ Public Class Form2
         lastUpdate = Format(Now, "yyyy/MM/dd HH:mm:ss")
         objWriter.Write(lastUpdate & vbCrLf)
 
-        a = 1
-        ' And binds tighter than Or: rows are written until one has all three columns empty, or a
-        ' reaches 200. This also moves a, the row that answer clicks write to.
-        Do Until Form1.Haw(a, 0) = "" And Form1.Haw(a, 1) = "" And Form1.Haw(a, 2) = "" Or a >= 200
-            objWriter.Write(Form1.Haw(a, 0) & vbCrLf)
-            objWriter.Write(Form1.Haw(a, 1) & vbCrLf)
-            objWriter.Write(Form1.Haw(a, 2) & vbCrLf)
-            a = a + 1
+        Dim i As Integer = 1
+        ' And binds tighter than Or: rows are written until one has all three columns empty, or i
+        ' reaches 200.
+        Do Until Form1.Haw(i, 0) = "" And Form1.Haw(i, 1) = "" And Form1.Haw(i, 2) = "" Or i >= 200
+            objWriter.Write(Form1.Haw(i, 0) & vbCrLf)
+            objWriter.Write(Form1.Haw(i, 1) & vbCrLf)
+            objWriter.Write(Form1.Haw(i, 2) & vbCrLf)
+            i = i + 1
         Loop
 
         ToolStripStatusLabel2.Text = "Last Update:" & lastUpdate
