@@ -76,7 +76,8 @@ Public Class Form2
         ToolStripStatusLabel2.Text = "Last Update:" & lastUpdate
 
 Lerro:
-        objWriter.Close()
+        If Err.Number <> 0 Then MsgBox(Err.Description, , "Hawaii")
+        If objWriter IsNot Nothing Then objWriter.Close()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click

@@ -82,6 +82,10 @@ Public Class QuizTests
         Assert.Equal("", BoxAfter(choice.Hawaiiisland))
         Assert.Equal("3", Forms.Form1.Haw(2, 1))
         Assert.Equal("Q3:Haleakala", choice.Question.Text)
+        Using New IO.FileStream("Hawaii.txt", IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.None)
+            BoxAfter(choice.Button1)
+        End Using
+        Assert.Equal("Last Update:" & lastUpdate, choice.ToolStripStatusLabel2.Text)
     End Sub
 
     <Fact>
