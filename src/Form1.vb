@@ -3,20 +3,20 @@ Public Class Form1
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim objReader As New System.IO.StreamReader("Hawaii.txt")
-        Dim a As Integer = 1
+        Dim row As Integer = 1
 
         ' Line 1 is the user name, line 2 the last update; then three lines a row.
         objReader.ReadLine()
         objReader.ReadLine()
-        Do Until objReader.EndOfStream Or a >= 200
-            Haw(a, 0) = objReader.ReadLine()
-            Haw(a, 1) = objReader.ReadLine()
-            Haw(a, 2) = objReader.ReadLine()
-            a = a + 1
+        Do Until objReader.EndOfStream Or row >= 200
+            Haw(row, 0) = objReader.ReadLine()
+            Haw(row, 1) = objReader.ReadLine()
+            Haw(row, 2) = objReader.ReadLine()
+            row = row + 1
         Loop
         objReader.Close()
 
-        setlbl(a)
+        setlbl(row)
     End Sub
 
     Public Sub setlbl(ByVal n As Integer)

@@ -1,5 +1,5 @@
 Public Class Form2
-    Dim a As Integer
+    Dim row As Integer
     Dim userName As String = ""
     Dim lastUpdate As String = ""
 
@@ -9,8 +9,8 @@ Public Class Form2
     End Sub
 
     Private Sub Form2_Load(sender As Object, e As EventArgs)
-        a = 1
-        Question.Text = "Q" & a & ":" & Form1.Haw(a, 0)
+        row = 1
+        Question.Text = "Q" & row & ":" & Form1.Haw(row, 0)
     End Sub
 
     Private Sub Honolulu_Click(sender As Object, e As EventArgs) Handles Honolulu.Click
@@ -31,24 +31,24 @@ Public Class Form2
 
     Private Sub NextQuestion(ByVal isla As String)
         ' Column 1 holds the pick, column 2 the expected answer.
-        If Form1.Haw(a, 0) = "" Then Exit Sub
-        Form1.Haw(a, 1) = isla
-        If Form1.Haw(a, 2) = isla Then
+        If Form1.Haw(row, 0) = "" Then Exit Sub
+        Form1.Haw(row, 1) = isla
+        If Form1.Haw(row, 2) = isla Then
 
         Else
             '失敗
             MsgBox("Mistake", , "Hawaii")
         End If
-        a = a + 1
+        row = row + 1
 
-        If a > 200 Then
+        If row > 200 Then
             Me.Close()
         End If
-        ' An empty question marks the end; a stays on it, so later clicks change nothing.
-        If Form1.Haw(a, 0) = "" Then
+        ' An empty question marks the end; row stays on it, so later clicks change nothing.
+        If Form1.Haw(row, 0) = "" Then
             Question.Text = "Question END"
         Else
-            Question.Text = "Q" & a & ":" & Form1.Haw(a, 0)
+            Question.Text = "Q" & row & ":" & Form1.Haw(row, 0)
         End If
     End Sub
 
@@ -81,12 +81,12 @@ Lerro:
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        a = 1
-        Do Until Form1.Haw(a, 0) = "" And Form1.Haw(a, 1) = "" And Form1.Haw(a, 2) = "" Or a >= 200
-            a = a + 1
+        row = 1
+        Do Until Form1.Haw(row, 0) = "" And Form1.Haw(row, 1) = "" And Form1.Haw(row, 2) = "" Or row >= 200
+            row = row + 1
         Loop
-        ' With rows 1 to 5 filled, a is 6 here.
-        Form1.setlbl(a)
+        ' With rows 1 to 5 filled, row is 6 here.
+        Form1.setlbl(row)
         Me.Close()
     End Sub
 End Class
