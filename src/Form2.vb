@@ -29,11 +29,11 @@ Public Class Form2
         NextQuestion("4")
     End Sub
 
-    Private Sub NextQuestion(ByVal isla As String)
+    Private Sub NextQuestion(ByVal island As String)
         ' Column 1 holds the pick, column 2 the expected answer.
         If Form1.Haw(row, 0) = "" Then Exit Sub
-        Form1.Haw(row, 1) = isla
-        If Form1.Haw(row, 2) = isla Then
+        Form1.Haw(row, 1) = island
+        If Form1.Haw(row, 2) = island Then
 
         Else
             '失敗
